@@ -7,16 +7,16 @@ Friend NotInheritable Class Fnv1aHash
 
     ' FNV-1a hash algorithm
     Friend Shared Function ComputeHash(ByVal text As String) As UInteger
-        Dim intRet As UInteger = FnvOffsetBasis
+        Dim hash As UInteger = FnvOffsetBasis
         ' Nothing and empty text both return the offset basis unchanged.
-        If (text IsNot Nothing) Then
+        If text IsNot Nothing Then
             For i As Integer = 0 To text.Length - 1
                 ' Mixes in whole UTF-16 code units rather than bytes, so results differ from
                 ' byte-wise FNV-1a.
-                intRet = (CUInt(AscW(text(i))) Xor intRet) * FnvPrime
+                hash = (CUInt(AscW(text(i))) Xor hash) * FnvPrime
             Next i
         End If
-        Return intRet
+        Return hash
     End Function
 
 End Class
