@@ -1,5 +1,3 @@
-Imports System.IO
-
 Namespace Year11DynamicData
 Partial Public NotInheritable Class SplashScreen
 
